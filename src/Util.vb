@@ -1,0 +1,7 @@
+''' <summary>
+''' Serializable class with no members.
+''' </summary>
+<Serializable()> _
+Public Class Util
+
+End Class

@@ -1,0 +1,42 @@
+Imports Ionic.Zip
+
+Public Class ZipUtils
+    ''' <summary>
+    ''' content must be a base64 zip archive. Invalid base64 throws FormatException. The result
+    ''' is the text of the entry named "tmp.txt", or an empty string when there is none.
+    ''' </summary>
+    Public Shared Function UnZipData(ByVal content As String) As String
+        Dim data As String = String.Empty
+        Try
+            Dim objMemorySource As New System.IO.MemoryStream(Convert.FromBase64String(content))
+            Dim zip As ZipFile = ZipFile.Read(objMemorySource)
+            If Not zip Is Nothing Then
+                For Each e As ZipEntry In zip
+                    ' Ordinal, case-sensitive match, so "TMP.TXT" or "dir/tmp.txt" is skipped.
+                    ' If several entries match, the last one wins.
+                    If e.FileName.Equals("tmp.txt") Then
+                        Dim objMemoryOhther As New System.IO.MemoryStream
+                        e.Extract(objMemoryOhther)
+                        If Not objMemoryOhther Is Nothing Then
+                            objMemoryOhther.Seek(0, IO.SeekOrigin.Begin)
+                            ' With no encoding given, StreamReader reads UTF-8 and honours a
+                            ' byte order mark.
+                            Dim sreader As New IO.StreamReader(objMemoryOhther)
+                            If Not sreader Is Nothing Then
+                                data = sreader.ReadToEnd()
+                            End If
+                            objMemoryOhther.Flush()
+                            objMemoryOhther.Close()
+                        End If
+
+                    End If
+                Next
+                zip.Dispose()
+                Return data
+            End If
+            Return ""
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
+End Class
