@@ -18,9 +18,9 @@ Public Class ObjectDataRefHelper
             Dim refName As String 'value  for attri refname
             Dim fldName As String 'value  for attri fldname
             Dim xValue As String 'inner text
-            Dim value As String
-            Dim xDisplay As String
-            Dim enDisplay As String
+            Dim value As String = Nothing
+            Dim xDisplay As String = Nothing
+            Dim enDisplay As String = Nothing
             ' Each /ObjectMessage/ObjDataRef node is one entry row. Its children carry the
             ' VALUE, DISPLAY and EN_DISPLAY fields.
             Dim xObjDataRef As XmlNodeList = xNodeList.Item(i).ChildNodes
@@ -52,9 +52,8 @@ Public Class ObjectDataRefHelper
                 refNameOld = refName
             End If
 
-            ' VB locals declared without an initializer inside a loop keep their value across
-            ' iterations. A field absent from a row therefore carries the previous row's
-            ' value.
+            ' value, xDisplay and enDisplay start each row as Nothing, so a field absent from a
+            ' row stays Nothing.
             objEntry = New ObjEntry
             objEntry.value = value
             objEntry.display = xDisplay
