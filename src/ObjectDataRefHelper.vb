@@ -43,9 +43,9 @@ Public Class ObjectDataRefHelper
                 End With
             Next
 
-            ' Only a change from the previous row's refname starts a group. Rows A, A, B, A
-            ' give three groups: A with 2 entries, B with 1, A with 1.
-            If refNameOld <> refName Then
+            ' The first row, and after it only a change from the previous row's refname, starts a
+            ' group. Rows A, A, B, A give three groups: A with 2 entries, B with 1, A with 1.
+            If objDataRef Is Nothing OrElse refNameOld <> refName Then
                 objDataRef = New ObjDataRef
                 objDataRef.refName = refName
                 result.Add(objDataRef)

@@ -47,6 +47,14 @@ Public Class XmlTests
         Assert.Empty(ObjectDataRefHelper.GetListObjDataRef(LoadXml("<ObjectMessage/>")))
     End Sub
 
+    <Fact>
+    Public Sub GetListObjDataRef_FirstRowWithoutRefname_StartsAGroup()
+        Dim groups = ObjectDataRefHelper.GetListObjDataRef(LoadXml("<ObjectMessage>" & Row("", "1", "One", "One EN") & "</ObjectMessage>"))
+        Assert.Equal("", Assert.Single(groups).refName)
+        Assert.Equal("1", Assert.Single(groups(0)).value)
+        Assert.Null(Assert.Single(Assert.Single(ObjectDataRefHelper.GetListObjDataRef(LoadXml("<ObjectMessage><ObjDataRef/></ObjectMessage>")))).value)
+    End Sub
+
     Private Shared Function Row(refName As String, value As String, display As String, enDisplay As String) As String
         Return String.Format("<ObjDataRef><e refname=""{0}"" fldname=""VALUE"">{1}</e><e refname=""{0}"" fldname=""DISPLAY"">{2}</e>" &
             "<e refname=""{0}"" fldname=""EN_DISPLAY"">{3}</e></ObjDataRef>", refName, value, display, enDisplay)
