@@ -15,7 +15,7 @@ Public Class ObjectDataRefHelper
         Dim objDataRef As ObjDataRef = Nothing
         Dim refNameOld As String = String.Empty
         For i = 0 To iCount - 1
-            Dim refName As String 'value  for attri refname
+            Dim refName As String = Nothing 'value  for attri refname
             Dim fldName As String 'value  for attri fldname
             Dim xValue As String 'inner text
             Dim value As String = Nothing
@@ -52,8 +52,8 @@ Public Class ObjectDataRefHelper
                 refNameOld = refName
             End If
 
-            ' value, xDisplay and enDisplay start each row as Nothing, so a field absent from a
-            ' row stays Nothing.
+            ' refName, value, xDisplay and enDisplay start each row as Nothing, so a field absent
+            ' from a row stays Nothing and a row without children has no refname.
             objEntry = New ObjEntry
             objEntry.value = value
             objEntry.display = xDisplay

@@ -31,9 +31,9 @@ Public Class XmlTests
         Dim groups = ObjectDataRefHelper.GetListObjDataRef(LoadXml("<ObjectMessage>" &
             Row("A", " 1 ", " One ", " One EN ") & Row("A", "2", "Two", "Two EN") &
             "<ObjDataRef><e refname=""B"" fldname=""VALUE""> 3 </e></ObjDataRef>" &
-            Row("A", "4", "Four", "Four EN") & "</ObjectMessage>"))
-        Assert.Equal({"A", "B", "A"}, groups.Select(Function(g) g.refName))
-        Assert.Equal({2, 1, 1}, groups.Select(Function(g) g.Count))
+            Row("A", "4", "Four", "Four EN") & "<ObjDataRef/></ObjectMessage>"))
+        Assert.Equal({"A", "B", "A", Nothing}, groups.Select(Function(g) g.refName))
+        Assert.Equal({2, 1, 1, 1}, groups.Select(Function(g) g.Count))
         Dim first As ObjEntry = groups(0)(0)
         Assert.Equal({"1", "One", "One EN"}, {first.value, first.display, first.en_display})
         Assert.Equal("3", groups(1)(0).value)
