@@ -15,18 +15,18 @@ Public Class ZipUtils
                     ' Ordinal, case-sensitive match, so "TMP.TXT" or "dir/tmp.txt" is skipped.
                     ' If several entries match, the last one wins.
                     If e.FileName.Equals("tmp.txt") Then
-                        Dim objMemoryOhther As New System.IO.MemoryStream
-                        e.Extract(objMemoryOhther)
-                        If Not objMemoryOhther Is Nothing Then
-                            objMemoryOhther.Seek(0, IO.SeekOrigin.Begin)
+                        Dim objMemoryOther As New System.IO.MemoryStream
+                        e.Extract(objMemoryOther)
+                        If Not objMemoryOther Is Nothing Then
+                            objMemoryOther.Seek(0, IO.SeekOrigin.Begin)
                             ' With no encoding given, StreamReader reads UTF-8 and honours a
                             ' byte order mark.
-                            Dim sreader As New IO.StreamReader(objMemoryOhther)
+                            Dim sreader As New IO.StreamReader(objMemoryOther)
                             If Not sreader Is Nothing Then
                                 data = sreader.ReadToEnd()
                             End If
-                            objMemoryOhther.Flush()
-                            objMemoryOhther.Close()
+                            objMemoryOther.Flush()
+                            objMemoryOther.Close()
                         End If
 
                     End If
