@@ -30,9 +30,6 @@ Public Class TxScope
     End Sub
 
     Protected Sub Complete()
-        Dim result As Boolean = True
-        ' result is always True, so this leaves isComplete unchanged.
-        isComplete = isComplete And result
         If isComplete And (Not txscope Is Nothing) Then
             ' Dispose runs whether or not Complete throws. An exception from Complete does not
             ' reach the caller.
