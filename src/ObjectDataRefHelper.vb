@@ -28,10 +28,10 @@ Public Class ObjectDataRefHelper
                 With xNodeRoot
                     ' A child without a refname or fldname attribute throws
                     ' NullReferenceException here.
-                    refName = CType(.Attributes.GetNamedItem("refname"), XmlAttribute).Value
-                    fldName = CType(.Attributes.GetNamedItem("fldname"), XmlAttribute).Value
+                    refName = .Attributes.GetNamedItem("refname").Value
+                    fldName = .Attributes.GetNamedItem("fldname").Value
 
-                    xValue = .InnerText.ToString()
+                    xValue = .InnerText
                     Select Case Trim(fldName)
                         Case "VALUE"
                             value = Trim(xValue)
